@@ -1,0 +1,3 @@
+Partial Public Class Form14
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,116 @@
+Imports System.Collections.Concurrent
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+' Die Tests teilen sich Global und die Datendateien, deshalb laufen sie nacheinander.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module Hilfen
+
+    Private ReadOnly Aufträge As New BlockingCollection(Of Action)
+    Private Oberfläche As Thread
+
+    ''' <summary>Titel der Meldungsfenster (MsgBox), die Bedienen geschlossen hat.</summary>
+    Public Meldungen As New List(Of String)
+
+    ''' <summary>
+    ''' Führt jeden Testschritt auf demselben STA-Thread aus: Global legt alle Formulare beim ersten
+    ''' Zugriff an, und unter Mono verarbeitet nur der Thread, der ein Fenster erzeugt hat, dessen
+    ''' Nachrichten.
+    ''' </summary>
+    Sub UI(ByVal Schritt As Action)
+        If Oberfläche Is Nothing Then
+            Oberfläche = New Thread(Sub()
+                                        For Each Auftrag In Aufträge.GetConsumingEnumerable()
+                                            Auftrag()
+                                        Next
+                                    End Sub)
+            Oberfläche.SetApartmentState(ApartmentState.STA)
+            Oberfläche.IsBackground = True
+            Oberfläche.Start()
+        End If
+        Dim Fehler As Exception = Nothing
+        Using Fertig As New ManualResetEventSlim
+            Aufträge.Add(Sub()
+                             Try
+                                 Meldungen.Clear()
+                                 Schritt()
+                             Catch ex As Exception
+                                 Fehler = ex
+                             End Try
+                             Fertig.Set()
+                         End Sub)
+            Fertig.Wait()
+        End Using
+        If Fehler IsNot Nothing Then ExceptionDispatchInfo.Capture(Fehler).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Ruft Öffnen auf, das Dialog modal zeigt, und führt Bedienung aus, sobald er sichtbar ist.
+    ''' Jedes Meldungsfenster, das dabei erscheint, wird geschlossen und in Meldungen vermerkt.
+    ''' </summary>
+    Sub Bedienen(ByVal Dialog As Form, ByVal Öffnen As Action, ByVal Bedienung As Action)
+        Dim Bedient As Boolean = False
+        Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                     If Fenster.GetType().Name = "MessageBoxForm" Then
+                                         Meldungen.Add(Fenster.Text)
+                                         Fenster.Close()
+                                     End If
+                                 Next
+                                 If Not Bedient AndAlso Dialog.Visible Then
+                                     Bedient = True
+                                     Bedienung()
+                                 End If
+                             End Sub
+        Uhr.Start()
+        Try
+            Öffnen()
+        Finally
+            Uhr.Dispose()
+        End Try
+    End Sub
+
+    Function Pfad(ByVal Datei As String) As String
+        Return Path.Combine(Application.StartupPath, Datei)
+    End Function
+
+    ''' <summary>
+    ''' Legt die Datendateien neben MediDate.exe in den Formaten an, die die Speicherroutinen
+    ''' schreiben: zwei Personen, drei Medikamente (Ramipril reicht nur 5 Tage), zwei Termine der
+    ''' Person 1 (nicht nach Datum geordnet) und ein Arzt.
+    ''' </summary>
+    Sub Testdaten_schreiben()
+        File.WriteAllLines(Pfad("Person.ini"), {"[Person]", "Müller", "Anna", "01.02.1950", "2",
+            "Schmidt", "Karl", "03.04.1948", "1", "", "", "", "0", "", "", ""})
+        Dim Med(300) As String
+        For z = 1 To 300
+            Med(z) = If(z Mod 5 = 0, "False", "")
+        Next
+        Med(0) = "[Medikamente]"
+        ' Ein Medikament belegt fünf Zeilen, ab 1 + (Person - 1) * 100 + (Platz - 1) * 5.
+        Array.Copy({"Aspirin", "100", "1", "Dr. Weber", "True"}, 0, Med, 1, 5)
+        Array.Copy({"Ramipril", "10", "2", "", "True"}, 0, Med, 6, 5)
+        Array.Copy({"Vitamin D", "50", "1", "", "False"}, 0, Med, 101, 5)
+        File.WriteAllLines(Pfad("Medikamente.ini"), Med)
+        Dim Ter(120) As String
+        Ter(0) = "[Termin]"
+        Array.Copy({"Dr. Weber", Today.AddDays(10).ToShortDateString, "10:00", ""}, 0, Ter, 1, 4)
+        Array.Copy({"Dr. Roth", Today.AddDays(3).ToShortDateString, "08:30", "nüchtern"}, 0, Ter, 5, 4)
+        File.WriteAllLines(Pfad("Arzttermine.ini"), Ter)
+        Dim Ärzte(200) As String
+        Ärzte(0) = "[Arzt]"
+        Array.Copy({"Weber", "Hans", "Allgemeinmedizin"}, 0, Ärzte, 1, 3)
+        File.WriteAllLines(Pfad("Arzt.ini"), Ärzte)
+        Dim DB(7600) As String
+        DB(0) = "[MedikamenteDB]"
+        File.WriteAllLines(Pfad("MediDB.ini"), DB)
+        W1 = 8
+        W2 = 22
+        PersonenAnzahl = 2
+        Einstellungen_speichern()
+        File.Delete(Pfad("print.ini"))
+    End Sub
+
+End Module
