@@ -21,6 +21,8 @@ Module Hilfen
     Sub UI(ByVal Schritt As Action)
         If Oberfläche Is Nothing Then
             Oberfläche = New Thread(Sub()
+                                        ' Fehler sollen den Test beenden, nicht ein Fehlerfenster öffnen.
+                                        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                                         For Each Auftrag In Aufträge.GetConsumingEnumerable()
                                             Auftrag()
                                         Next
@@ -46,11 +48,13 @@ Module Hilfen
     End Sub
 
     ''' <summary>
-    ''' Ruft Öffnen auf, das Dialog modal zeigt, und führt Bedienung aus, sobald er sichtbar ist.
-    ''' Jedes Meldungsfenster, das dabei erscheint, wird geschlossen und in Meldungen vermerkt.
+    ''' Ruft Öffnen auf, das Dialog modal zeigt, führt Bedienung aus, sobald er sichtbar ist, und
+    ''' schließt ihn danach, falls er noch offen ist. Jedes Meldungsfenster, das dabei erscheint,
+    ''' wird geschlossen und in Meldungen vermerkt. Ein Fehler der Bedienung wird danach geworfen.
     ''' </summary>
     Sub Bedienen(ByVal Dialog As Form, ByVal Öffnen As Action, ByVal Bedienung As Action)
         Dim Bedient As Boolean = False
+        Dim Fehler As Exception = Nothing
         Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Uhr.Tick, Sub()
                                  For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -61,7 +65,12 @@ Module Hilfen
                                  Next
                                  If Not Bedient AndAlso Dialog.Visible Then
                                      Bedient = True
-                                     Bedienung()
+                                     Try
+                                         Bedienung()
+                                     Catch ex As Exception
+                                         Fehler = ex
+                                     End Try
+                                     If Dialog.Visible Then Dialog.Close()
                                  End If
                              End Sub
         Uhr.Start()
@@ -70,6 +79,7 @@ Module Hilfen
         Finally
             Uhr.Dispose()
         End Try
+        If Fehler IsNot Nothing Then ExceptionDispatchInfo.Capture(Fehler).Throw()
     End Sub
 
     Function Pfad(ByVal Datei As String) As String
@@ -79,7 +89,7 @@ Module Hilfen
     ''' <summary>
     ''' Legt die Datendateien neben MediDate.exe in den Formaten an, die die Speicherroutinen
     ''' schreiben: zwei Personen, drei Medikamente (Ramipril reicht nur 5 Tage), zwei Termine der
-    ''' Person 1 (nicht nach Datum geordnet) und ein Arzt.
+    ''' Person 1 (nicht nach Datum geordnet), ein Arzt und die Standard-Einstellungen.
     ''' </summary>
     Sub Testdaten_schreiben()
         File.WriteAllLines(Pfad("Person.ini"), {"[Person]", "Müller", "Anna", "01.02.1950", "2",
@@ -108,9 +118,25 @@ Module Hilfen
         File.WriteAllLines(Pfad("MediDB.ini"), DB)
         W1 = 8
         W2 = 22
+        W1Farbe = Color.Red
+        W2Farbe = Color.Orange
+        P1Farbe = Color.RosyBrown
+        P2Farbe = Color.RosyBrown
+        P3Farbe = Color.RosyBrown
         PersonenAnzahl = 2
         Einstellungen_speichern()
         File.Delete(Pfad("print.ini"))
+    End Sub
+
+    ''' <summary>Lädt alle Daten in der Reihenfolge von main.</summary>
+    Sub Laden()
+        Einstellungen_lesen()
+        Person_Laden()
+        Datum_Berechnen()
+        Medi_Laden()
+        Arzt_Laden()
+        ArztTermin_Laden()
+        Medi_DB_Laden()
     End Sub
 
 End Module
