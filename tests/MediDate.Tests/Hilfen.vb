@@ -53,31 +53,35 @@ Module Hilfen
     ''' wird geschlossen und in Meldungen vermerkt. Ein Fehler der Bedienung wird danach geworfen.
     ''' </summary>
     Sub Bedienen(ByVal Dialog As Form, ByVal Öffnen As Action, ByVal Bedienung As Action)
-        Dim Bedient As Boolean = False
         Dim Fehler As Exception = Nothing
+        ' Zwei Uhren: unter Mono tickt eine Uhr nicht, solange ihr eigener Tick eine Meldung zeigt.
+        Dim Wächter As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Wächter.Tick, Sub()
+                                     For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                         If Fenster.GetType().Name = "MessageBoxForm" Then
+                                             Meldungen.Add(Fenster.Text)
+                                             Fenster.Close()
+                                         End If
+                                     Next
+                                 End Sub
         Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Uhr.Tick, Sub()
-                                 For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                     If Fenster.GetType().Name = "MessageBoxForm" Then
-                                         Meldungen.Add(Fenster.Text)
-                                         Fenster.Close()
-                                     End If
-                                 Next
-                                 If Not Bedient AndAlso Dialog.Visible Then
-                                     Bedient = True
-                                     Try
-                                         Bedienung()
-                                     Catch ex As Exception
-                                         Fehler = ex
-                                     End Try
-                                     If Dialog.Visible Then Dialog.Close()
-                                 End If
+                                 If Not Dialog.Visible Then Return
+                                 Uhr.Stop()
+                                 Try
+                                     Bedienung()
+                                 Catch ex As Exception
+                                     Fehler = ex
+                                 End Try
+                                 If Dialog.Visible Then Dialog.Close()
                              End Sub
+        Wächter.Start()
         Uhr.Start()
         Try
             Öffnen()
         Finally
             Uhr.Dispose()
+            Wächter.Dispose()
         End Try
         If Fehler IsNot Nothing Then ExceptionDispatchInfo.Capture(Fehler).Throw()
     End Sub
