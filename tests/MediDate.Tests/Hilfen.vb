@@ -10,7 +10,10 @@ Module Hilfen
     Private ReadOnly Aufträge As New BlockingCollection(Of Action)
     Private Oberfläche As Thread
 
-    ''' <summary>Titel der Meldungsfenster (MsgBox), die Bedienen geschlossen hat.</summary>
+    ''' <summary>
+    ''' Titel der Meldungsfenster (MsgBox), Standarddialoge (unter Mono DialogForm, etwa der
+    ''' Druckdialog) und Druckvorschauen, die Bedienen geschlossen hat.
+    ''' </summary>
     Public Meldungen As New List(Of String)
 
     ''' <summary>
@@ -49,8 +52,9 @@ Module Hilfen
 
     ''' <summary>
     ''' Ruft Öffnen auf, das Dialog modal zeigt, führt Bedienung aus, sobald er sichtbar ist, und
-    ''' schließt ihn danach, falls er noch offen ist. Jedes Meldungsfenster, das dabei erscheint,
-    ''' wird geschlossen und in Meldungen vermerkt. Ein Fehler der Bedienung wird danach geworfen.
+    ''' schließt ihn danach, falls er noch offen ist. Jedes Meldungsfenster, jeder Standarddialog
+    ''' und jede Druckvorschau, die dabei erscheinen, werden ohne OK geschlossen und in Meldungen
+    ''' vermerkt. Ein Fehler der Bedienung wird danach geworfen.
     ''' </summary>
     Sub Bedienen(ByVal Dialog As Form, ByVal Öffnen As Action, ByVal Bedienung As Action)
         Dim Fehler As Exception = Nothing
@@ -58,9 +62,10 @@ Module Hilfen
         Dim Wächter As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Wächter.Tick, Sub()
                                      For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                         If Fenster.GetType().Name = "MessageBoxForm" Then
+                                         If {"MessageBoxForm", "DialogForm", "PrintPreviewDialog"}.Contains(Fenster.GetType().Name) Then
                                              Meldungen.Add(Fenster.Text)
-                                             Fenster.Close()
+                                             ' Eine Meldung wird mit OK beantwortet, ein Dialog abgebrochen
+                                             Fenster.DialogResult = If(Fenster.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
                                          End If
                                      Next
                                  End Sub
