@@ -1545,7 +1545,7 @@ Module [Global]
         If agg(2) <> "" Then
             KL = CDbl(agg(2))                          'Von der Kommandozeile auslesen
             For k = 1 To 3
-                For j = 1 To 9
+                For j = 1 To 10
                     If CStr(ArztTerminDate(k, j)) <> "" Then
                         Tagex = DateDiff(DateInterval.DayOfYear, Now, CDate(ArztTerminDate(k, j)))
                         If Tagex <= KL Then

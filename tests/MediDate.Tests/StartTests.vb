@@ -19,6 +19,58 @@ Public Class StartTests
            End Sub)
     End Sub
 
+    <Fact>
+    Sub Vorrat_wird_um_die_Tage_seit_dem_letzten_Speichern_einmal_verringert()
+        UI(Sub()
+               Testdaten_schreiben()
+               File.SetLastWriteTime(Pfad("Medikamente.ini"), Now.AddDays(-3))
+               Laden()
+               Laden()
+               Assert.Equal({"97", "4", "50"}, {MedicAnzTabl(1, 1), MedicAnzTabl(1, 2), MedicAnzTabl(2, 1)})
+               Assert.Equal("2 Tage", HauptForm.ListView1.Items(1).SubItems(4).Text)
+               Assert.Equal("97", File.ReadAllLines(Pfad("Medikamente.ini"))(2))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Sub Warnung_mit_m_zeigt_nahe_Termine_und_knappe_Medikamente()
+        UI(Sub()
+               Testdaten_schreiben()
+               Laden()
+               ' Person 3 hat alle zehn Termine in vier Tagen
+               For s = 1 To 10
+                   ArztTerminArzt(3, s) = "Dr. " & s
+                   ArztTerminDate(3, s) = Today.AddDays(4).ToShortDateString
+               Next
+               agg = {"MediDate.exe", "-m", "5"}
+               Warnung = False
+               Watch_Termin()
+               Watch_Medic()
+               Dim Termine, Medikamente As String()
+               Bedienen(Watcher, Sub() Watcher.ShowDialog(),
+                        Sub()
+                            Termine = Watcher.ListView212.Items.Cast(Of ListViewItem).Select(Function(z) z.SubItems(2).Text).ToArray()
+                            Medikamente = Watcher.ListView211.Items.Cast(Of ListViewItem).Select(Function(z) z.SubItems(1).Text).ToArray()
+                        End Sub)
+               Assert.True(Warnung)
+               Assert.Equal(11, Termine.Length)
+               Assert.Equal("Dr. Roth", Termine(0))
+               Assert.Equal("Dr. 10", Termine(10))
+               Assert.Equal({"Ramipril"}, Medikamente)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Sub Testzeit_Hinweis_nennt_die_verbrauchten_Tage()
+        UI(Sub()
+               LizenzDiff = 5
+               Dim Text As String = ""
+               Dim Hinweis As New Form12
+               Bedienen(Hinweis, Sub() Hinweis.ShowDialog(), Sub() Text = Hinweis.Label1.Text)
+               Assert.Contains("seit 5 von 29", Text)
+           End Sub)
+    End Sub
+
     Private Function Spalte(ByVal Liste As ListView, ByVal Nr As Integer) As String()
         Return Liste.Items.Cast(Of ListViewItem).Select(Function(Zeile) Zeile.SubItems(Nr).Text).ToArray()
     End Function
