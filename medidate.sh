@@ -13,8 +13,9 @@ if ! dpkg -s $pakete >/dev/null 2>&1; then
 fi
 
 # Drucker: CUPS mit der cups-pdf-Warteschlange "PDF" als Standarddrucker
-pgrep -x cupsd >/dev/null || als_root cupsd
-for versuch in $(seq 40); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
+laeuft() { lpstat -r 2>/dev/null | grep -q "is running"; }
+laeuft || als_root cupsd
+for versuch in $(seq 40); do laeuft && break; sleep 0.5; done
 if ! lpstat -p PDF >/dev/null 2>&1; then
     als_root lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 fi
