@@ -6,7 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 als_root() { if [ "$(id -u)" = 0 ]; then "$@"; else sudo "$@"; fi; }
 
-pakete="mono-complete libgdiplus xvfb xauth cups printer-driver-cups-pdf"
+pakete="mono-complete libgdiplus xvfb cups printer-driver-cups-pdf"
 if ! dpkg -s $pakete >/dev/null 2>&1; then
     als_root apt-get update
     als_root env DEBIAN_FRONTEND=noninteractive apt-get install -y $pakete

@@ -11,8 +11,8 @@ Module Hilfen
     Private Oberfläche As Thread
 
     ''' <summary>
-    ''' Titel der Meldungsfenster (MsgBox), Standarddialoge (unter Mono DialogForm, etwa der
-    ''' Druckdialog) und Druckvorschauen, die Bedienen geschlossen hat.
+    ''' Titel der Meldungsfenster (MsgBox), Testzeit-Hinweise (Form12), Standarddialoge (unter Mono
+    ''' DialogForm, etwa der Druckdialog) und Druckvorschauen, die Bedienen geschlossen hat.
     ''' </summary>
     Public Meldungen As New List(Of String)
 
@@ -52,9 +52,9 @@ Module Hilfen
 
     ''' <summary>
     ''' Ruft Öffnen auf, das Dialog modal zeigt, führt Bedienung aus, sobald er sichtbar ist, und
-    ''' schließt ihn danach, falls er noch offen ist. Jedes Meldungsfenster, jeder Standarddialog
-    ''' und jede Druckvorschau, die dabei erscheinen, werden ohne OK geschlossen und in Meldungen
-    ''' vermerkt. Ein Fehler der Bedienung wird danach geworfen.
+    ''' schließt ihn danach, falls er noch offen ist. Meldungen und Testzeit-Hinweise, die dabei
+    ''' erscheinen, werden mit OK beantwortet, Standarddialoge und Druckvorschauen abgebrochen;
+    ''' ihre Titel kommen in Meldungen. Ein Fehler der Bedienung wird danach geworfen.
     ''' </summary>
     Sub Bedienen(ByVal Dialog As Form, ByVal Öffnen As Action, ByVal Bedienung As Action)
         Dim Fehler As Exception = Nothing
@@ -62,11 +62,16 @@ Module Hilfen
         Dim Wächter As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler Wächter.Tick, Sub()
                                      For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                         If {"MessageBoxForm", "DialogForm", "PrintPreviewDialog"}.Contains(Fenster.GetType().Name) Then
-                                             Meldungen.Add(Fenster.Text)
-                                             ' Eine Meldung wird mit OK beantwortet, ein Dialog abgebrochen
-                                             Fenster.DialogResult = If(Fenster.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
-                                         End If
+                                         If Fenster Is Dialog Then Continue For
+                                         Select Case Fenster.GetType().Name
+                                             Case "MessageBoxForm", "Form12"
+                                                 Fenster.DialogResult = DialogResult.OK
+                                             Case "DialogForm", "PrintPreviewDialog"
+                                                 Fenster.DialogResult = DialogResult.Cancel
+                                             Case Else
+                                                 Continue For
+                                         End Select
+                                         Meldungen.Add(Fenster.Text)
                                      Next
                                  End Sub
         Dim Uhr As New System.Windows.Forms.Timer With {.Interval = 50}

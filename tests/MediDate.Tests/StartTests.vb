@@ -4,7 +4,9 @@ Public Class StartTests
     Sub Start_füllt_die_Listen_des_Hauptfensters_aus_den_Datendateien()
         UI(Sub()
                Testdaten_schreiben()
-               Dim Medikamente1, Medikamente2, Termine1 As String()
+               Dim Medikamente1 As String() = Nothing
+               Dim Medikamente2 As String() = Nothing
+               Dim Termine1 As String() = Nothing
                Bedienen(HauptForm, AddressOf main,
                         Sub()
                             Medikamente1 = Spalte(HauptForm.ListView1, 1)
@@ -12,7 +14,8 @@ Public Class StartTests
                             Termine1 = Spalte(HauptForm.ListView4, 0)
                             HauptForm.Close()
                         End Sub)
-               Assert.Empty(Meldungen)
+               ' Keine Hinweise auf neue Dateien; ab dem zweiten Tag erinnert main an die Testzeit
+               Assert.All(Meldungen, Sub(Titel) Assert.Equal("MediDate - Testversion", Titel))
                Assert.Equal({"Aspirin", "Ramipril"}, Medikamente1)
                Assert.Equal({"Vitamin D"}, Medikamente2)
                Assert.Equal({"Dr. Roth", "Dr. Weber"}, Termine1)
@@ -46,7 +49,8 @@ Public Class StartTests
                Warnung = False
                Watch_Termin()
                Watch_Medic()
-               Dim Termine, Medikamente As String()
+               Dim Termine As String() = Nothing
+               Dim Medikamente As String() = Nothing
                Bedienen(Watcher, Sub() Watcher.ShowDialog(),
                         Sub()
                             Termine = Watcher.ListView212.Items.Cast(Of ListViewItem).Select(Function(z) z.SubItems(2).Text).ToArray()
