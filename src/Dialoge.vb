@@ -11,4 +11,15 @@ Module Dialoge
         Next
     End Sub
 
+    ''' <summary>
+    ''' Der erste Platz von 1 bis Anzahl, der nicht Belegt ist; Anzahl + 1, wenn alle belegt sind.
+    ''' </summary>
+    Function Erster_freier(ByVal Anzahl As Integer, ByVal Belegt As Func(Of Integer, Boolean)) As Integer
+        Dim Platz As Integer = 1
+        Do While Platz <= Anzahl AndAlso Belegt(Platz)
+            Platz += 1
+        Loop
+        Return Platz
+    End Function
+
 End Module

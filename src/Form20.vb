@@ -24,15 +24,12 @@ Public Class Form20
     ''' Trägt den Hersteller in den ersten freien der 5 Plätze des gewählten Präparates ein.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim f As Integer = 1
+        Dim f As Integer = Erster_freier(5, Function(n) MedizFirm(MedizAktuell, n).Trim <> "")
 
         If ComboBox1.Text.Trim = "" Then
             MsgBox("Bitte geben Sie den Hersteller an.", MsgBoxStyle.Exclamation, "Hinweis")
             Exit Sub
         End If
-        Do While f <= 5 AndAlso MedizFirm(MedizAktuell, f).Trim <> ""
-            f += 1
-        Loop
         If f > 5 Then
             MsgBox("Es können höchstens 5 Hersteller eingetragen werden.", MsgBoxStyle.Exclamation, "Hinweis")
             Exit Sub

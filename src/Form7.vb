@@ -71,10 +71,7 @@ Public Class Form7
             Exit Sub
         End If
         If ArztNeu Then
-            a = 1
-            Do While a <= 20 AndAlso Arzt(a, 1) <> ""
-                a += 1
-            Loop
+            a = Erster_freier(20, Function(n) Arzt(n, 1) <> "")
             If a > 20 Then
                 MsgBox("Es können höchstens 20 Ärzte eingetragen werden.", MsgBoxStyle.Exclamation, "Hinweis")
                 Exit Sub
