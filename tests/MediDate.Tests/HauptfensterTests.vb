@@ -71,7 +71,7 @@ Public Class HauptfensterTests
                           Assert.Equal("Dr. Weber", HauptForm.ListView4.Items(0).Text)
                       End Sub)
                Dim Termine = File.ReadAllLines(Pfad("Arzttermine.ini"))
-               Assert.Equal({"Dr. Weber", Today.AddDays(10).ToShortDateString, "10:00", "", "", "", "", ""}, Termine.Skip(1).Take(8).ToArray())
+               Assert.Equal({"Dr. Weber", Today.AddDays(20).ToShortDateString, "10:00", "", "", "", "", ""}, Termine.Skip(1).Take(8).ToArray())
                Assert.Equal(1, ArztTerminAnzahl(1))
            End Sub)
     End Sub

@@ -120,7 +120,7 @@ Module Hilfen
         File.WriteAllLines(Pfad("Medikamente.ini"), Med)
         Dim Ter(120) As String
         Ter(0) = "[Termin]"
-        Array.Copy({"Dr. Weber", Today.AddDays(10).ToShortDateString, "10:00", ""}, 0, Ter, 1, 4)
+        Array.Copy({"Dr. Weber", Today.AddDays(20).ToShortDateString, "10:00", ""}, 0, Ter, 1, 4)
         Array.Copy({"Dr. Roth", Today.AddDays(3).ToShortDateString, "08:30", "nüchtern"}, 0, Ter, 5, 4)
         File.WriteAllLines(Pfad("Arzttermine.ini"), Ter)
         Dim Ärzte(200) As String

@@ -39,13 +39,17 @@ Public Class StartTests
     Sub Warnung_mit_m_zeigt_nahe_Termine_und_knappe_Medikamente()
         UI(Sub()
                Testdaten_schreiben()
+               ' Vitamin D (nicht beobachtet) reicht nur noch 3 Tage
+               Dim Med = File.ReadAllLines(Pfad("Medikamente.ini"))
+               Med(102) = "3"
+               File.WriteAllLines(Pfad("Medikamente.ini"), Med)
                Laden()
                ' Person 3 hat alle zehn Termine in vier Tagen
                For s = 1 To 10
                    ArztTerminArzt(3, s) = "Dr. " & s
                    ArztTerminDate(3, s) = Today.AddDays(4).ToShortDateString
                Next
-               agg = {"MediDate.exe", "-m", "5"}
+               agg = {"MediDate.exe", "-m", "7"}
                Warnung = False
                Watch_Termin()
                Watch_Medic()
@@ -72,6 +76,15 @@ Public Class StartTests
                Dim Hinweis As New Form12
                Bedienen(Hinweis, Sub() Hinweis.ShowDialog(), Sub() Text = Hinweis.Label1.Text)
                Assert.Contains("seit 5 von 29", Text)
+               LizenzDiff = 30
+               Hinweis = New Form12
+               Bedienen(Hinweis, Sub() Hinweis.ShowDialog(),
+                        Sub()
+                            Text = Hinweis.Label1.Text
+                            ' Sonst beendet das Schließen den Testlauf
+                            LizenzDiff = 0
+                        End Sub)
+               Assert.Contains("Testzeit von 29 Tagen ist abgelaufen", Text)
            End Sub)
     End Sub
 
