@@ -96,6 +96,11 @@ Module Hilfen
         If Fehler IsNot Nothing Then ExceptionDispatchInfo.Capture(Fehler).Throw()
     End Sub
 
+    ''' <summary>Die Texte der Spalte Nr aller Zeilen einer Liste.</summary>
+    Function Spalte(ByVal Liste As ListView, ByVal Nr As Integer) As String()
+        Return Liste.Items.Cast(Of ListViewItem).Select(Function(Zeile) Zeile.SubItems(Nr).Text).ToArray()
+    End Function
+
     Function Pfad(ByVal Datei As String) As String
         Return Path.Combine(Application.StartupPath, Datei)
     End Function

@@ -57,8 +57,8 @@ Public Class StartTests
                Dim Medikamente As String() = Nothing
                Bedienen(Watcher, Sub() Watcher.ShowDialog(),
                         Sub()
-                            Termine = Watcher.ListView212.Items.Cast(Of ListViewItem).Select(Function(z) z.SubItems(2).Text).ToArray()
-                            Medikamente = Watcher.ListView211.Items.Cast(Of ListViewItem).Select(Function(z) z.SubItems(1).Text).ToArray()
+                            Termine = Spalte(Watcher.ListView212, 2)
+                            Medikamente = Spalte(Watcher.ListView211, 1)
                         End Sub)
                Assert.True(Warnung)
                Assert.Equal(11, Termine.Length)
@@ -87,9 +87,5 @@ Public Class StartTests
                Assert.Contains("Testzeit von 29 Tagen ist abgelaufen", Text)
            End Sub)
     End Sub
-
-    Private Function Spalte(ByVal Liste As ListView, ByVal Nr As Integer) As String()
-        Return Liste.Items.Cast(Of ListViewItem).Select(Function(Zeile) Zeile.SubItems(Nr).Text).ToArray()
-    End Function
 
 End Class

@@ -19,7 +19,7 @@ Public Class TerminArztTests
                             Termin.Button1.PerformClick()
                         End Sub)
                Assert.Equal(3, ArztTerminAnzahl(1))
-               Assert.Equal({"Weber", "Dr. Roth", "Dr. Weber"}, HauptForm.ListView4.Items.Cast(Of ListViewItem).Select(Function(z) z.Text).ToArray())
+               Assert.Equal({"Weber", "Dr. Roth", "Dr. Weber"}, Spalte(HauptForm.ListView4, 0))
                Assert.Equal(Morgen.ToShortDateString & "; 09:15", HauptForm.ListView4.Items(0).SubItems(1).Text)
                Assert.Equal({"Weber", Morgen.ToShortDateString, "09:15", "Zeile 1_||Zeile 2"}, File.ReadAllLines(Pfad("Arzttermine.ini")).Skip(1).Take(4).ToArray())
                ArztTermin_Laden()
