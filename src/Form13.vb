@@ -9,6 +9,8 @@ Public Class Form13
     End Sub
 
     Private m_AktPage As Long
+    Private m_Gedruckt As Integer   ' Einträge, die schon gedruckt sind
+    Private m_Eintrag As Integer    ' Einträge, die die aktuelle Seite bisher durchgezählt hat
 
 
     Private Sub Form13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -346,13 +348,14 @@ Public Class Form13
         Const menue_V As Integer = 25
 
 
-        ' Dokument_Drucken and Button6_Click reset m_AktPage to 0 before each Print, so the first
-        ' page prints as page 1.
+        ' PrintDocument1_BeginPrint resets m_AktPage to 0 before each print run, including the
+        ' preview and printing from it, so the first page prints as page 1.
         m_AktPage = m_AktPage + 1 ' Seitenzähler erhöhen
         ' Zeile is the running vertical position in mm. Take one person with a header row and
         ' three medications: 25 becomes 37 after the name bar, 43 after the header, 61 after three
         ' rows, and 67 after the spacing for the person.
         Zeile = 25
+        m_Eintrag = 0
 
         ' All coordinates below are in millimetres, while the fonts keep their point sizes. The
         ' header sits at 15 mm, the footer at 280 mm, and the left edge is menue_V = 25 mm.
@@ -372,23 +375,25 @@ Public Class Form13
         For i = 1 To 3
             If PersonDruck(i) = True Then
                 ' Personenname Drucken
-                Ort = New RectangleF(menue_V, Zeile, 160, 10)
-                ' The silver bar is 160 mm wide. The name text is inset to a 130 mm box starting
-                ' at x = 30 and is centred vertically in the 10 mm height.
-                e.Graphics.FillRectangle(Brushes.Silver, Ort)
-                Format.Alignment = StringAlignment.Near
-                Format.LineAlignment = StringAlignment.Center
-                Ort = New RectangleF(30, Zeile, 130, 10)
-                e.Graphics.DrawString(PersonName(i) + ", " + PersonVName(i) + " - " + PersonGeb(i), Font_Kfett, SolidBrush_K, Ort, Format)
-                ' The bar is 10 mm high, and a 2 mm gap follows it.
-                Zeile = Zeile + 12
+                If Passt(Zeile, 12) Then
+                    Ort = New RectangleF(menue_V, Zeile, 160, 10)
+                    ' The silver bar is 160 mm wide. The name text is inset to a 130 mm box starting
+                    ' at x = 30 and is centred vertically in the 10 mm height.
+                    e.Graphics.FillRectangle(Brushes.Silver, Ort)
+                    Format.Alignment = StringAlignment.Near
+                    Format.LineAlignment = StringAlignment.Center
+                    Ort = New RectangleF(30, Zeile, 130, 10)
+                    e.Graphics.DrawString(PersonName(i) + ", " + PersonVName(i) + " - " + PersonGeb(i), Font_Kfett, SolidBrush_K, Ort, Format)
+                    ' The bar is 10 mm high, and a 2 mm gap follows it.
+                    Zeile = Zeile + 12
+                End If
 
 
                 ' Hole die Medikamenteneinträge ab:
                 If MedDruck = True Then
                     ' The column header is drawn only when slot 1 is filled. Entries in later
                     ' slots still print even if slot 1 is empty.
-                    If MedicPräperat(i, 1).Trim <> "" Then
+                    If MedicPräperat(i, 1).Trim <> "" AndAlso Passt(Zeile, 6) Then
                         e.Graphics.DrawString("Präparat", Font_Kfett, SolidBrush_K, menue_V, Zeile)
                         e.Graphics.DrawString("Stk.", Font_Kfett, SolidBrush_K, 60, Zeile)
                         e.Graphics.DrawString("Tage", Font_Kfett, SolidBrush_K, 70, Zeile)
@@ -398,7 +403,7 @@ Public Class Form13
                     End If
                     ' Medication slots run from 1 to 20 per person, and empty names are skipped.
                     For j = 1 To 20
-                        If MedicPräperat(i, j).Trim <> "" Then
+                        If MedicPräperat(i, j).Trim <> "" AndAlso Passt(Zeile, 6) Then
                             e.Graphics.DrawString(MedicPräperat(i, j), Font_K, SolidBrush_K, menue_V, Zeile)
                             e.Graphics.DrawString(MedicAnzTabl(i, j), Font_K, SolidBrush_K, 60, Zeile)
                             e.Graphics.DrawString(MedicAusrFür(i, j), Font_K, SolidBrush_K, 70, Zeile)
@@ -410,7 +415,7 @@ Public Class Form13
                 End If
                 ' Hole die Arzttermine:
                 If TerminDruck = True Then
-                    If ArztTerminArzt(i, 1).Trim <> "" Then
+                    If ArztTerminArzt(i, 1).Trim <> "" AndAlso Passt(Zeile, 6) Then
                         e.Graphics.DrawString("Datum", Font_Kfett, SolidBrush_K, menue_V, Zeile)
                         e.Graphics.DrawString("Zeit", Font_Kfett, SolidBrush_K, 80, Zeile)
                         e.Graphics.DrawString("Arzt", Font_Kfett, SolidBrush_K, 95, Zeile)
@@ -419,7 +424,7 @@ Public Class Form13
                     ' Appointment slots run from 1 to 10 per person. A slot counts as filled when
                     ' its doctor field is non-empty.
                     For j = 1 To 10
-                        If ArztTerminArzt(i, j).Trim <> "" Then
+                        If ArztTerminArzt(i, j).Trim <> "" AndAlso Passt(Zeile, 6) Then
                             e.Graphics.DrawString(ArztTerminDate(i, j), Font_K, SolidBrush_K, menue_V, Zeile)
                             e.Graphics.DrawString(ArztTerminTime(i, j), Font_K, SolidBrush_K, 80, Zeile)
                             e.Graphics.DrawString(ArztTerminArzt(i, j), Font_K, SolidBrush_K, 95, Zeile)
@@ -428,14 +433,40 @@ Public Class Form13
                     Next
                 End If
 
-                ' This adds extra space between persons.
-                Zeile = Zeile + 6
+                ' This adds extra space between persons, on the page that holds the person's last
+                ' entry.
+                If m_Eintrag = m_Gedruckt Then Zeile = Zeile + 6
             End If
         Next
 
-        'Dokumentenende
-        e.HasMorePages = False
+        'Dokumentenende, wenn kein Eintrag mehr offen ist
+        e.HasMorePages = m_Eintrag > m_Gedruckt
 
+        SolidBrush_K.Dispose()
+        SolidBrush_g.Dispose()
+        Font_K.Dispose()
+        Font_Kfett.Dispose()
+        font_K1.Dispose()
+        font_K1fett.Dispose()
+        Format.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Zählt die Einträge (Namensbalken, Spaltenköpfe, Zeilen) einer Seite der Reihe nach durch.
+    ''' Wahr nur für den nächsten noch nicht gedruckten Eintrag, und nur wenn er mit seiner Höhe
+    ''' über der Fußzeile (280 mm) Platz hat; die übrigen folgen auf der nächsten Seite.
+    ''' </summary>
+    Private Function Passt(ByVal Zeile As Integer, ByVal Höhe As Integer) As Boolean
+        m_Eintrag += 1
+        If m_Eintrag <> m_Gedruckt + 1 Or Zeile + Höhe > 275 Then Return False
+        m_Gedruckt = m_Eintrag
+        Return True
+    End Function
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        ' Jeder Druck und jede Vorschau, auch der Druck aus der Vorschau, beginnt mit Seite 1
+        m_AktPage = 0
+        m_Gedruckt = 0
     End Sub
 
     Private Sub Button4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.MouseEnter

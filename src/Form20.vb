@@ -14,7 +14,7 @@ Public Class Form20
     Private Sub Form20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Firmen_Einlesen()
         ComboBox1.Items.Clear()
-        For h As Integer = 1 To 100
+        For h As Integer = 1 To 500
             If Hersteller(h) <> "" Then ComboBox1.Items.Add(Hersteller(h))
         Next
         ComboBox1.Text = ""

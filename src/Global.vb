@@ -113,7 +113,7 @@ Module [Global]
     Public CVoices(1, 7) As String
 
     Public MedizZusaANz(100) As Integer
-    Public Hersteller(100) As String
+    Public Hersteller(500) As String
     Public MedizName(100) As String
     Public MedizStük(100, 5) As Integer
     Public MedizFirm(100, 5) As String
@@ -556,6 +556,8 @@ Module [Global]
 
             If "[Medikamente]" <> LineInput(ff) Then
                 MsgBox("Fehler beim öffnen der Datei Medikamente.ini!", MsgBoxStyle.Critical, "Fehler")
+                FileClose(ff)
+                Exit Sub                                                     'Datei nicht überschreiben
             Else
                 ' All 3 × 20 slots are read regardless of PersonAnzMedic. This matches the fixed
                 ' layout Medi_Speichern writes: a header, then five lines per slot.
@@ -596,10 +598,7 @@ Module [Global]
                             ' days, and the stock below becomes 30 − 2 × 3 = 24.
                             MedicAusrFür(i, j) = Reicht_Noch(CDbl(MedicAnzTabl(i, j)), CDbl(MedicEinahme(i, j))) 'Errechnung Reicht für
                             If Tagesdifferenz <> 0 Then                                                                         'Weniger Tabletten
-                                ' The intake is converted with CInt here but with CDbl in
-                                ' Reicht_Noch, so a fractional intake is rounded only in this
-                                ' subtraction.
-                                MedicAnzTabl(i, j) = CDbl(MedicAnzTabl(i, j)) - (CInt(MedicEinahme(i, j)) * Tagesdifferenz)     'abziehen. BisDate wird neu errechnet
+                                MedicAnzTabl(i, j) = CDbl(MedicAnzTabl(i, j)) - (CDbl(MedicEinahme(i, j)) * Tagesdifferenz)     'abziehen. BisDate wird neu errechnet
                             End If
                         End If
                         ' The supply covers today as well, hence minus one: 12 days left gives
@@ -1002,6 +1001,7 @@ Module [Global]
                 ' next Medi_Speichern.
                 If Anzahl < 0 Then
                     MedicWatch(1, i) = False                                  'Ausschalten
+                    Farbe = Color.White
                 ElseIf Anzahl >= 0 And Anzahl <= W1 Then
                     Farbe = W1Farbe
                 ElseIf Anzahl >= W1 + 1 And Anzahl <= W2 Then
@@ -1054,6 +1054,7 @@ Module [Global]
                 Anzahl = CInt(MedicAusrFür(2, i))
                 If Anzahl < 0 Then                                    'Ob Zahl vorherrscht wird ganz oben geprüft
                     MedicWatch(2, i) = False
+                    Farbe = Color.White
                 ElseIf Anzahl >= 0 And Anzahl <= W1 Then
                     Farbe = W1Farbe
                 ElseIf Anzahl >= W1 + 1 And Anzahl <= W2 Then
@@ -1104,6 +1105,7 @@ Module [Global]
                 Anzahl = CInt(MedicAusrFür(3, i))
                 If Anzahl < 0 Then                                    'Ob Zahl vorherrscht wird ganz oben geprüft
                     MedicWatch(3, i) = False
+                    Farbe = Color.White
                 ElseIf Anzahl >= 0 And Anzahl <= W1 Then
                     Farbe = W1Farbe
                 ElseIf Anzahl >= W1 + 1 And Anzahl <= W2 Then
@@ -1125,7 +1127,7 @@ Module [Global]
         For i = 1 To ArztTerminAnzahl(1)
             item4 = HauptForm.ListView4.Items.Add(ArztTerminArzt(1, i))
             ' CDate requires every counted slot to hold a parseable date.
-            item4.SubItems.Add(Format("d", CDate(ArztTerminDate(1, i)).ToShortDateString) & "; " & ArztTerminTime(1, i))
+            item4.SubItems.Add(Format(CDate(ArztTerminDate(1, i)), "d") & "; " & ArztTerminTime(1, i))
         Next
     End Sub
 
@@ -1133,7 +1135,7 @@ Module [Global]
         HauptForm.ListView5.Items.Clear()
         For i = 1 To ArztTerminAnzahl(2)
             item5 = HauptForm.ListView5.Items.Add(ArztTerminArzt(2, i))
-            item5.SubItems.Add(Format("d", CDate(ArztTerminDate(2, i)).ToShortDateString) & "; " & ArztTerminTime(2, i))
+            item5.SubItems.Add(Format(CDate(ArztTerminDate(2, i)), "d") & "; " & ArztTerminTime(2, i))
         Next
     End Sub
 
@@ -1141,7 +1143,7 @@ Module [Global]
         HauptForm.ListView6.Items.Clear()
         For i = 1 To ArztTerminAnzahl(3)
             item6 = HauptForm.ListView6.Items.Add(ArztTerminArzt(3, i))
-            item6.SubItems.Add(Format("d", CDate(ArztTerminDate(3, i)).ToShortDateString) & "; " & ArztTerminTime(3, i))
+            item6.SubItems.Add(Format(CDate(ArztTerminDate(3, i)), "d") & "; " & ArztTerminTime(3, i))
         Next
     End Sub
 
@@ -1188,7 +1190,7 @@ Module [Global]
     Sub Firmen_Einlesen()
         Dim Counter As Integer = 0
         Dim Sort(500) As String
-        For i = 1 To 100
+        For i = 1 To 500
             Hersteller(i) = ""
         Next
         For i = 1 To 100

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Public Class DruckTests
 
     <Fact>
-    Sub Zwei_Personen_mit_Medikamenten_und_Terminen_passen_auf_eine_Seite()
+    Sub Kurze_Liste_passt_auf_eine_Seite_lange_geht_auf_weiteren_Seiten_weiter()
         UI(Sub()
                Testdaten_schreiben()
                Laden()
@@ -20,6 +20,22 @@ Public Class DruckTests
                    DruckE.PrintDocument1.PrintController = Vorher
                End Try
                Assert.Single(Vorschau.GetPreviewPageInfo())
+               ' Drei Personen mit je 20 Medikamenten und 10 Terminen brauchen drei Seiten
+               For p = 1 To 3
+                   PersonDruck(p) = True
+                   For s = 1 To 20
+                       MedicPräperat(p, s) = "Präparat " & s
+                       If s <= 10 Then ArztTerminArzt(p, s) = "Dr. " & s
+                   Next
+               Next
+               Vorschau = New PreviewPrintController
+               DruckE.PrintDocument1.PrintController = Vorschau
+               Try
+                   DruckE.PrintDocument1.Print()
+               Finally
+                   DruckE.PrintDocument1.PrintController = Vorher
+               End Try
+               Assert.Equal(3, Vorschau.GetPreviewPageInfo().Length)
            End Sub)
     End Sub
 

@@ -32,6 +32,20 @@ Public Class StartTests
                Assert.Equal({"97", "4", "50"}, {MedicAnzTabl(1, 1), MedicAnzTabl(1, 2), MedicAnzTabl(2, 1)})
                Assert.Equal("2 Tage", HauptForm.ListView1.Items(1).SubItems(4).Text)
                Assert.Equal("97", File.ReadAllLines(Pfad("Medikamente.ini"))(2))
+               ' Eine halbe Tablette am Tag, vier Tage später: zwei weniger
+               Dim Med = File.ReadAllLines(Pfad("Medikamente.ini"))
+               Med(3) = (0.5).ToString
+               File.WriteAllLines(Pfad("Medikamente.ini"), Med)
+               File.SetLastWriteTime(Pfad("Medikamente.ini"), Now.AddDays(-4))
+               Laden()
+               Assert.Equal("95", MedicAnzTabl(1, 1))
+               ' Eine Datei ohne Kopfzeile meldet Medi_Laden und lässt sie unverändert
+               Med(0) = "Medikamente"
+               File.WriteAllLines(Pfad("Medikamente.ini"), Med)
+               Datum_Berechnen()
+               Bedienen(HauptForm, AddressOf Medi_Laden, Sub() Return)
+               Assert.Equal({"Fehler"}, Meldungen)
+               Assert.Equal(Med, File.ReadAllLines(Pfad("Medikamente.ini")))
            End Sub)
     End Sub
 
