@@ -11,15 +11,19 @@ Public Class DruckTests
                PersonDruck(2) = True
                MedDruck = True
                TerminDruck = True
-               Dim Vorher = DruckE.PrintDocument1.PrintController
-               Dim Vorschau As New PreviewPrintController
-               DruckE.PrintDocument1.PrintController = Vorschau
-               Try
-                   DruckE.PrintDocument1.Print()
-               Finally
-                   DruckE.PrintDocument1.PrintController = Vorher
-               End Try
-               Assert.Single(Vorschau.GetPreviewPageInfo())
+               ' Druckt in eine Vorschau und gibt deren Seiten zurück
+               Dim Seiten = Function()
+                                Dim Vorher = DruckE.PrintDocument1.PrintController
+                                Dim Vorschau As New PreviewPrintController
+                                DruckE.PrintDocument1.PrintController = Vorschau
+                                Try
+                                    DruckE.PrintDocument1.Print()
+                                Finally
+                                    DruckE.PrintDocument1.PrintController = Vorher
+                                End Try
+                                Return Vorschau.GetPreviewPageInfo()
+                            End Function
+               Assert.Single(Seiten())
                ' Drei Personen mit je 20 Medikamenten und 10 Terminen brauchen drei Seiten
                For p = 1 To 3
                    PersonDruck(p) = True
@@ -28,14 +32,7 @@ Public Class DruckTests
                        If s <= 10 Then ArztTerminArzt(p, s) = "Dr. " & s
                    Next
                Next
-               Vorschau = New PreviewPrintController
-               DruckE.PrintDocument1.PrintController = Vorschau
-               Try
-                   DruckE.PrintDocument1.Print()
-               Finally
-                   DruckE.PrintDocument1.PrintController = Vorher
-               End Try
-               Assert.Equal(3, Vorschau.GetPreviewPageInfo().Length)
+               Assert.Equal(3, Seiten().Length)
            End Sub)
     End Sub
 
