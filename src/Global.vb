@@ -193,7 +193,7 @@ Module [Global]
         Leere_Files_erstellen()
         ' Falls back to 7 and 21 when either threshold is 0. These differ from the declared
         ' defaults 8 and 22, which are what a newly created Config.ini receives.
-        If Not (Not W1 = 0 And Not W2 = 0) Then   'Ersatz für Config.ini
+        If W1 = 0 Or W2 = 0 Then   'Ersatz für Config.ini
             W1 = 7
             W2 = 21
         End If
@@ -339,9 +339,8 @@ Module [Global]
     Sub Person_Laden()
         Dim PName As String
         Dim Wo As Boolean
-        Dim Err As Exception
 
-        Wo = File.Exists((Application.StartupPath) & "\Person.ini")
+        Wo = File.Exists(Application.StartupPath & "\Person.ini")
 
         If Wo = False Then              'Leerfile erstellen
             For i = 1 To 3
@@ -353,7 +352,7 @@ Module [Global]
             Next
         Else  '###### Lesen ######
             ff = FreeFile()
-            FileOpen(ff, (Application.StartupPath) & "\Person.ini", OpenMode.Input)
+            FileOpen(ff, Application.StartupPath & "\Person.ini", OpenMode.Input)
 
             ' Option Compare Text makes the header checks case-insensitive. On a header mismatch
             ' the records are skipped, but the picture-path lines below are still read.
@@ -382,7 +381,7 @@ Module [Global]
                 For i = 1 To 3
                     BildPfad(i) = LineInput(ff).Trim
                 Next
-            Catch Err
+            Catch
             End Try
 
             FileClose(ff)
@@ -402,7 +401,7 @@ Module [Global]
         Dim Wo As Boolean
 
         For i = 1 To 3
-            Wo = File.Exists((BildPfad(i)))
+            Wo = File.Exists(BildPfad(i))
 
             If Wo = False Then
                 BildPfad(i) = ""
@@ -419,37 +418,37 @@ Module [Global]
         Dim Wo As Boolean
 
         '*** Person ***
-        Wo = File.Exists((Application.StartupPath) & "\Person.ini")
+        Wo = File.Exists(Application.StartupPath & "\Person.ini")
         If Wo = False Then
             MsgBox("Erstelle Leer-File für Personendaten", vbOKOnly Or vbInformation, "Hinweis")
             Person_Speichern()
         End If
         '*** Speicher***
-        Wo = File.Exists((Application.StartupPath) & "\Medikamente.ini")
+        Wo = File.Exists(Application.StartupPath & "\Medikamente.ini")
         If Wo = False Then
             MsgBox("Erstelle Leer-File für Medikamentenverwaltung", vbOKOnly Or vbInformation, "Hinweis")
             Medi_Speichern()
         End If
         '*** MedizDB ***
-        Wo = File.Exists((Application.StartupPath) & "\MediDB.ini")
+        Wo = File.Exists(Application.StartupPath & "\MediDB.ini")
         If Wo = False Then
             MsgBox("Erstelle Leer-File für Medikamentendatenbank", vbOKOnly Or vbInformation, "Hinweis")
             Medi_DB_Speichern()
         End If
         '*** Arzt ***
-        Wo = File.Exists((Application.StartupPath) & "\Arzt.ini")
+        Wo = File.Exists(Application.StartupPath & "\Arzt.ini")
         If Wo = False Then
             MsgBox("Erstelle Leer-File für Arztdaten", vbOKOnly Or vbInformation, "Hinweis")
             Arzt_Speichern()
         End If
         '*** Termin ***
-        Wo = File.Exists((Application.StartupPath) & "\Arzttermine.ini")
+        Wo = File.Exists(Application.StartupPath & "\Arzttermine.ini")
         If Wo = False Then
             MsgBox("Erstelle Leer-File für Termindaten", vbOKOnly Or vbInformation, "Hinweis")
             ArztTermin_Speichern()
         End If
         '*** Config ***
-        Wo = File.Exists((Application.StartupPath) & "\Config.ini")
+        Wo = File.Exists(Application.StartupPath & "\Config.ini")
         If Wo = False Then
             MsgBox("Erstelle Leer-File für Konfiguration", vbOKOnly Or vbInformation, "Hinweis")
             Einstellungen_speichern()
@@ -463,7 +462,7 @@ Module [Global]
     ''' </summary>
     Sub Person_Speichern()
         ff = FreeFile()
-        FileOpen(ff, (Application.StartupPath) & "\Person.ini", OpenMode.Output)
+        FileOpen(ff, Application.StartupPath & "\Person.ini", OpenMode.Output)
 
         PrintLine(ff, "[Person]")
 
@@ -490,9 +489,9 @@ Module [Global]
         HauptForm.TextBox2.Text = PersonVName(1)
         HauptForm.TextBox3.Text = PersonGeb(1)
         If PersonName(1).Trim <> "" Then
-            HauptForm.MenuItem5.Text = CStr(PersonVName(1) & " " & PersonName(1))
-            HauptForm.MenuItem16.Text = CStr(PersonVName(1) & " " & PersonName(1))
-            HauptForm.MenuItem29.Text = CStr(PersonVName(1) & " " & PersonName(1))
+            HauptForm.MenuItem5.Text = PersonVName(1) & " " & PersonName(1)
+            HauptForm.MenuItem16.Text = PersonVName(1) & " " & PersonName(1)
+            HauptForm.MenuItem29.Text = PersonVName(1) & " " & PersonName(1)
         Else
             HauptForm.MenuItem5.Text = "Person 1"
             HauptForm.MenuItem16.Text = "Person 1"
@@ -503,9 +502,9 @@ Module [Global]
         HauptForm.TextBox5.Text = PersonVName(2)
         HauptForm.TextBox6.Text = PersonGeb(2)
         If PersonName(2).Trim <> "" Then
-            HauptForm.MenuItem6.Text = CStr(PersonVName(2) & " " & PersonName(2))
-            HauptForm.MenuItem17.Text = CStr(PersonVName(2) & " " & PersonName(2))
-            HauptForm.MenuItem30.Text = CStr(PersonVName(2) & " " & PersonName(2))
+            HauptForm.MenuItem6.Text = PersonVName(2) & " " & PersonName(2)
+            HauptForm.MenuItem17.Text = PersonVName(2) & " " & PersonName(2)
+            HauptForm.MenuItem30.Text = PersonVName(2) & " " & PersonName(2)
         Else
             HauptForm.MenuItem6.Text = "Person 2"
             HauptForm.MenuItem17.Text = "Person 2"
@@ -516,9 +515,9 @@ Module [Global]
         HauptForm.TextBox8.Text = PersonVName(3)
         HauptForm.TextBox9.Text = PersonGeb(3)
         If PersonName(3).Trim <> "" Then
-            HauptForm.MenuItem7.Text = CStr(PersonVName(3) & " " & PersonName(3))
-            HauptForm.MenuItem18.Text = CStr(PersonVName(3) & " " & PersonName(3))
-            HauptForm.MenuItem31.Text = CStr(PersonVName(3) & " " & PersonName(3))
+            HauptForm.MenuItem7.Text = PersonVName(3) & " " & PersonName(3)
+            HauptForm.MenuItem18.Text = PersonVName(3) & " " & PersonName(3)
+            HauptForm.MenuItem31.Text = PersonVName(3) & " " & PersonName(3)
         Else
             HauptForm.MenuItem7.Text = "Person 3"
             HauptForm.MenuItem18.Text = "Person 3"
@@ -538,7 +537,7 @@ Module [Global]
     Sub Medi_Laden()
         Dim Wo As Boolean
 
-        Wo = File.Exists((Application.StartupPath) & "\Medikamente.ini")
+        Wo = File.Exists(Application.StartupPath & "\Medikamente.ini")
 
         If Wo = False Then      'Kein File vorhanden
             For i = 1 To 3           'Feld leeren
@@ -552,7 +551,7 @@ Module [Global]
             Next
         Else
             ff = FreeFile()                                                  '###### Lesen ######
-            FileOpen(ff, (Application.StartupPath) & "\Medikamente.ini", OpenMode.Input)
+            FileOpen(ff, Application.StartupPath & "\Medikamente.ini", OpenMode.Input)
 
             If "[Medikamente]" <> LineInput(ff) Then
                 MsgBox("Fehler beim öffnen der Datei Medikamente.ini!", MsgBoxStyle.Critical, "Fehler")
@@ -570,7 +569,7 @@ Module [Global]
                         MedicArzt(i, j) = LineInput(ff).Trim
                         ' Medi_Speichern writes Booleans as True or False, which CBool parses
                         ' back.
-                        MedicWatch(i, j) = CBool((LineInput(ff).Trim))
+                        MedicWatch(i, j) = CBool(LineInput(ff).Trim)
                     Next
                 Next
             End If
@@ -603,7 +602,7 @@ Module [Global]
                         End If
                         ' The supply covers today as well, hence minus one: 12 days left gives
                         ' today plus 11. Unwatched slots keep whatever BisDate they had before.
-                        MedicBisDate(i, j) = (DateAdd(DateInterval.DayOfYear, CInt(MedicAusrFür(i, j)) - 1, Now)).ToShortDateString
+                        MedicBisDate(i, j) = DateAdd(DateInterval.DayOfYear, CInt(MedicAusrFür(i, j)) - 1, Now).ToShortDateString
 
                     End If
                 Next
@@ -621,7 +620,7 @@ Module [Global]
 
     Sub Medi_Speichern()
         ff = FreeFile()
-        FileOpen(ff, (Application.StartupPath) & "\Medikamente.ini", OpenMode.Output)
+        FileOpen(ff, Application.StartupPath & "\Medikamente.ini", OpenMode.Output)
         PrintLine(ff, "[Medikamente]")
 
         'Zeilenweises übertragen in Datei
@@ -646,7 +645,7 @@ Module [Global]
         Dim ret As String
         Dim Wo As Boolean
 
-        Wo = File.Exists((Application.StartupPath) & "\MediDB.ini")
+        Wo = File.Exists(Application.StartupPath & "\MediDB.ini")
 
         If Wo = False Then
             For i = 1 To 100
@@ -672,7 +671,7 @@ Module [Global]
             '###### Lesen ######
             ff = FreeFile()
             MedizAnzahl = 0
-            FileOpen(ff, (Application.StartupPath) & "\MediDB.ini", OpenMode.Input)
+            FileOpen(ff, Application.StartupPath & "\MediDB.ini", OpenMode.Input)
 
             If "[MedikamenteDB]" <> LineInput(ff) Then
                 MsgBox("Fehler beim öffnen der Datei MediDB.ini!", MsgBoxStyle.Critical, "Fehler")
@@ -724,7 +723,7 @@ Module [Global]
     Sub Medi_DB_Speichern()
         Dim ret As String
         ff = FreeFile()
-        FileOpen(ff, (Application.StartupPath) & "\MediDB.ini", OpenMode.Output)
+        FileOpen(ff, Application.StartupPath & "\MediDB.ini", OpenMode.Output)
         PrintLine(ff, "[MedikamenteDB]")
 
         For i = 1 To 100
@@ -756,7 +755,7 @@ Module [Global]
 
     Sub Arzt_Speichern()
         ff = FreeFile()
-        FileOpen(ff, (Application.StartupPath) & "\Arzt.ini", OpenMode.Output)
+        FileOpen(ff, Application.StartupPath & "\Arzt.ini", OpenMode.Output)
         PrintLine(ff, "[Arzt]")
         For i = 1 To 20
             For j = 1 To 10
@@ -776,7 +775,7 @@ Module [Global]
         Dim ret As String
         Dim Wo As Boolean
 
-        Wo = File.Exists((Application.StartupPath) & "\Arzt.ini")
+        Wo = File.Exists(Application.StartupPath & "\Arzt.ini")
 
         If Wo = False Then
             For i = 1 To 20
@@ -789,7 +788,7 @@ Module [Global]
 
             ff = FreeFile()                                                    '###### Lesen ######
             ArztAnzahl = 0
-            FileOpen(ff, (Application.StartupPath) & "\Arzt.ini", OpenMode.Input)
+            FileOpen(ff, Application.StartupPath & "\Arzt.ini", OpenMode.Input)
 
             If "[Arzt]" <> LineInput(ff) Then
                 MsgBox("Fehler", MsgBoxStyle.Critical, "Fehler beim öffnen der Datei Arzt.ini!")
@@ -822,7 +821,7 @@ Module [Global]
         'Datum Uhrzeit
 
         ff = FreeFile()
-        FileOpen(ff, (Application.StartupPath) & "\Arzttermine.ini", OpenMode.Output)
+        FileOpen(ff, Application.StartupPath & "\Arzttermine.ini", OpenMode.Output)
         PrintLine(ff, "[Termin]")
         For i = 1 To 3
             For j = 1 To 10
@@ -838,7 +837,7 @@ Module [Global]
     Sub ArztTermin_Laden()
         Dim Wo As Boolean
 
-        Wo = File.Exists((Application.StartupPath) & "\Arzttermine.ini")
+        Wo = File.Exists(Application.StartupPath & "\Arzttermine.ini")
 
         If Wo = False Then
             For i = 1 To 3
@@ -855,7 +854,7 @@ Module [Global]
             ArztTerminAnzahl(1) = 0                                           '###### Lesen ######
             ArztTerminAnzahl(2) = 0
             ArztTerminAnzahl(3) = 0
-            FileOpen(ff, (Application.StartupPath) & "\Arzttermine.ini", OpenMode.Input)
+            FileOpen(ff, Application.StartupPath & "\Arzttermine.ini", OpenMode.Input)
 
             If "[Termin]" <> LineInput(ff) Then                   'Ab hier nötig, da die Personendateien bei MediDate.3 gelegentlich fehlen
                 MsgBox("Fehler", MsgBoxStyle.Critical, "Fehler beim öffnen der Datei Arzt.ini!")
@@ -893,7 +892,7 @@ Module [Global]
         ' DateDiff with DayOfYear counts calendar-day boundaries, not full 24-hour spans: a save
         ' at 23:00 and a start at 01:00 the next day give 1. This must run before Medi_Laden,
         ' because Medi_Laden rewrites the file and so resets LastWriteTime.
-        Tagesdifferenz = DateDiff(DateInterval.DayOfYear, CDate(FICB.LastWriteTime), [Now])
+        Tagesdifferenz = DateDiff(DateInterval.DayOfYear, FICB.LastWriteTime, [Now])
     End Sub
 
 #End Region
@@ -921,7 +920,7 @@ Module [Global]
         Dim Wert As String
         Dim Wo As Boolean
 
-        Wo = File.Exists((Application.StartupPath) & "\Config.ini")
+        Wo = File.Exists(Application.StartupPath & "\Config.ini")
 
         If Wo = False Then
             Exit Sub
@@ -980,8 +979,8 @@ Module [Global]
             item1.SubItems.Add(MedicAnzTabl(1, i))
             item1.SubItems.Add(MedicEinahme(1, i))
             If MedicWatch(1, i) = True Then
-                item1.SubItems.Add(CStr(MedicAusrFür(1, i) & " Tage"))
-                item1.SubItems.Add(CStr(MedicBisDate(1, i)))
+                item1.SubItems.Add(MedicAusrFür(1, i) & " Tage")
+                item1.SubItems.Add(MedicBisDate(1, i))
             Else
                 item1.SubItems.Add("")
                 item1.SubItems.Add("")
@@ -1038,8 +1037,8 @@ Module [Global]
             item2.SubItems.Add(MedicAnzTabl(2, i))
             item2.SubItems.Add(MedicEinahme(2, i))
             If MedicWatch(2, i) = True Then
-                item2.SubItems.Add(CStr(MedicAusrFür(2, i) & " Tage"))
-                item2.SubItems.Add(CStr(MedicBisDate(2, i)))
+                item2.SubItems.Add(MedicAusrFür(2, i) & " Tage")
+                item2.SubItems.Add(MedicBisDate(2, i))
             Else
                 item2.SubItems.Add("")
                 item2.SubItems.Add("")
@@ -1089,8 +1088,8 @@ Module [Global]
             item3.SubItems.Add(MedicAnzTabl(3, i))
             item3.SubItems.Add(MedicEinahme(3, i))
             If MedicWatch(3, i) = True Then
-                item3.SubItems.Add(CStr(MedicAusrFür(3, i) & " Tage"))
-                item3.SubItems.Add(CStr(MedicBisDate(3, i)))
+                item3.SubItems.Add(MedicAusrFür(3, i) & " Tage")
+                item3.SubItems.Add(MedicBisDate(3, i))
             Else
                 item3.SubItems.Add("")
                 item3.SubItems.Add("")
@@ -1232,9 +1231,6 @@ Module [Global]
 
 
             For i = Gap To NumToCompare
-                ' Anfangswert des rechten Vergleichselements:
-                j = i - Gap + 1
-
                 ' So lange ein rechtes Element existiert, werden die beiden Vergleichselemente gepaart und bei Bedarf die linken- und rechtsstehenden Werte vertauscht:
                 For j = i - Gap + 1 To 1 Step -Gap
                     ' Sind die Werte sortiert, so wird der Vergleich abgebrochen
@@ -1342,12 +1338,7 @@ Module [Global]
     ''' with 3 elapsed days the result is 9.
     ''' </summary>
     Function Reicht_Noch(ByVal vorhanden As Double, ByVal Einnahme As Double) As Double
-        Dim Ret As Double
-        Dim Erg As Double
-
-        Ret = vorhanden / Einnahme
-        Erg = Math.Round(Ret, 0) - Tagesdifferenz
-        Reicht_Noch = Erg
+        Return Math.Round(vorhanden / Einnahme, 0) - Tagesdifferenz
     End Function
 
     ''' <summary>
@@ -1407,7 +1398,7 @@ Module [Global]
                 Ausgabe_überprüfen = Prüftext
                 Exit Function
             End If
-            Array1 = Microsoft.VisualBasic.Split(Prüftext.ToString.Trim, "_||")
+            Array1 = Split(Prüftext, "_||")
             ' Split yields zc + 1 parts, one more than the markers counted.
             For zk = 0 To zc
                 If Array1(zk) Is Nothing Then
@@ -1548,7 +1539,7 @@ Module [Global]
             KL = CDbl(agg(2))                          'Von der Kommandozeile auslesen
             For k = 1 To 3
                 For j = 1 To 10
-                    If CStr(ArztTerminDate(k, j)) <> "" Then
+                    If ArztTerminDate(k, j) <> "" Then
                         Tagex = DateDiff(DateInterval.DayOfYear, Now, CDate(ArztTerminDate(k, j)))
                         If Tagex <= KL Then
                             Warnung = True
@@ -1603,8 +1594,7 @@ Module [Global]
         If CShort(Stunde) < 10 Then Stunde = "0" & Stunde
         If CShort(Minute) < 10 Then Minute = "0" & Minute
         If CShort(Sekunde) < 10 Then Sekunde = "0" & Sekunde
-        Dim ret As String = Jahr & Monat & Tag & "T" & Stunde & Minute & Sekunde & "Z"
-        Return ret
+        Return Jahr & Monat & Tag & "T" & Stunde & Minute & Sekunde & "Z"
     End Function
 
     ''' <summary>
