@@ -258,33 +258,33 @@ Public Class Form13
             it = rw.GetEnumerator()
 
             While it.MoveNext()
-                Dim value As String = it.Key.ToString
-                If value = "CHB1" Then
+                Dim Schlüssel As String = it.Key.ToString
+                If Schlüssel = "CHB1" Then
                     ' The stored values are the strings "True" and "False" from Boolean.ToString.
                     If CBool(it.Value.ToString) = True Then
                         PersonDruck(1) = True
                     Else
                         PersonDruck(1) = False
                     End If
-                ElseIf value = "CHB2" Then
+                ElseIf Schlüssel = "CHB2" Then
                     If CBool(it.Value.ToString) = True Then
                         PersonDruck(2) = True
                     Else
                         PersonDruck(2) = False
                     End If
-                ElseIf value = "CHB3" Then
+                ElseIf Schlüssel = "CHB3" Then
                     If CBool(it.Value.ToString) = True Then
                         PersonDruck(3) = True
                     Else
                         PersonDruck(3) = False
                     End If
-                ElseIf value = "CHB4" Then
+                ElseIf Schlüssel = "CHB4" Then
                     If CBool(it.Value.ToString) = True Then
                         TerminDruck = True
                     Else
                         TerminDruck = False
                     End If
-                ElseIf value = "CHB5" Then
+                ElseIf Schlüssel = "CHB5" Then
                     If CBool(it.Value.ToString) = True Then
                         MedDruck = True
                     Else
@@ -337,15 +337,13 @@ Public Class Form13
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim SolidBrush_K As New System.Drawing.SolidBrush(System.Drawing.Color.Black)
-        Dim SolidBrush_g As New System.Drawing.SolidBrush(System.Drawing.Color.Silver)
         Dim Font_K As New System.Drawing.Font("Arial", 10)
         Dim Font_Kfett As New System.Drawing.Font("Arial", 10, System.Drawing.FontStyle.Bold)
         Dim font_K1 As New System.Drawing.Font("Arial", 8)
-        Dim font_K1fett As New System.Drawing.Font("Arial", 8, System.Drawing.FontStyle.Bold)
         Dim Ort As RectangleF
         Dim Zeile As Integer
         Dim Format As New StringFormat
-        Const menue_V As Integer = 25
+        Const Rand_links As Integer = 25
 
 
         ' PrintDocument1_BeginPrint resets m_AktPage to 0 before each print run, including the
@@ -358,14 +356,14 @@ Public Class Form13
         m_Eintrag = 0
 
         ' All coordinates below are in millimetres, while the fonts keep their point sizes. The
-        ' header sits at 15 mm, the footer at 280 mm, and the left edge is menue_V = 25 mm.
+        ' header sits at 15 mm, the footer at 280 mm, and the left edge is Rand_links = 25 mm.
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
 
         'Kopfzeile drucken
-        e.Graphics.DrawString("MediDate", Font_K, SolidBrush_K, menue_V, 15)
+        e.Graphics.DrawString("MediDate", Font_K, SolidBrush_K, Rand_links, 15)
 
         'Seitenzahl drucken
-        e.Graphics.DrawString("Seite " & m_AktPage, font_K1, SolidBrush_K, menue_V, 280)
+        e.Graphics.DrawString("Seite " & m_AktPage, font_K1, SolidBrush_K, Rand_links, 280)
 
         'Datum drucken
         e.Graphics.DrawString("Datum " & Now.ToShortDateString, font_K1, SolidBrush_K, 150, 280)
@@ -376,7 +374,7 @@ Public Class Form13
             If PersonDruck(i) = True Then
                 ' Personenname Drucken
                 If Passt(Zeile, 12) Then
-                    Ort = New RectangleF(menue_V, Zeile, 160, 10)
+                    Ort = New RectangleF(Rand_links, Zeile, 160, 10)
                     ' The silver bar is 160 mm wide. The name text is inset to a 130 mm box starting
                     ' at x = 30 and is centred vertically in the 10 mm height.
                     e.Graphics.FillRectangle(Brushes.Silver, Ort)
@@ -394,7 +392,7 @@ Public Class Form13
                     ' The column header is drawn only when slot 1 is filled. Entries in later
                     ' slots still print even if slot 1 is empty.
                     If MedicPräperat(i, 1).Trim <> "" AndAlso Passt(Zeile, 6) Then
-                        e.Graphics.DrawString("Präparat", Font_Kfett, SolidBrush_K, menue_V, Zeile)
+                        e.Graphics.DrawString("Präparat", Font_Kfett, SolidBrush_K, Rand_links, Zeile)
                         e.Graphics.DrawString("Stk.", Font_Kfett, SolidBrush_K, 60, Zeile)
                         e.Graphics.DrawString("Tage", Font_Kfett, SolidBrush_K, 70, Zeile)
                         e.Graphics.DrawString("bis", Font_Kfett, SolidBrush_K, 80, Zeile)
@@ -404,7 +402,7 @@ Public Class Form13
                     ' Medication slots run from 1 to 20 per person, and empty names are skipped.
                     For j = 1 To 20
                         If MedicPräperat(i, j).Trim <> "" AndAlso Passt(Zeile, 6) Then
-                            e.Graphics.DrawString(MedicPräperat(i, j), Font_K, SolidBrush_K, menue_V, Zeile)
+                            e.Graphics.DrawString(MedicPräperat(i, j), Font_K, SolidBrush_K, Rand_links, Zeile)
                             e.Graphics.DrawString(MedicAnzTabl(i, j), Font_K, SolidBrush_K, 60, Zeile)
                             e.Graphics.DrawString(MedicAusrFür(i, j), Font_K, SolidBrush_K, 70, Zeile)
                             e.Graphics.DrawString(MedicBisDate(i, j), Font_K, SolidBrush_K, 80, Zeile)
@@ -416,7 +414,7 @@ Public Class Form13
                 ' Hole die Arzttermine:
                 If TerminDruck = True Then
                     If ArztTerminArzt(i, 1).Trim <> "" AndAlso Passt(Zeile, 6) Then
-                        e.Graphics.DrawString("Datum", Font_Kfett, SolidBrush_K, menue_V, Zeile)
+                        e.Graphics.DrawString("Datum", Font_Kfett, SolidBrush_K, Rand_links, Zeile)
                         e.Graphics.DrawString("Zeit", Font_Kfett, SolidBrush_K, 80, Zeile)
                         e.Graphics.DrawString("Arzt", Font_Kfett, SolidBrush_K, 95, Zeile)
                         Zeile = Zeile + 6
@@ -425,7 +423,7 @@ Public Class Form13
                     ' its doctor field is non-empty.
                     For j = 1 To 10
                         If ArztTerminArzt(i, j).Trim <> "" AndAlso Passt(Zeile, 6) Then
-                            e.Graphics.DrawString(ArztTerminDate(i, j), Font_K, SolidBrush_K, menue_V, Zeile)
+                            e.Graphics.DrawString(ArztTerminDate(i, j), Font_K, SolidBrush_K, Rand_links, Zeile)
                             e.Graphics.DrawString(ArztTerminTime(i, j), Font_K, SolidBrush_K, 80, Zeile)
                             e.Graphics.DrawString(ArztTerminArzt(i, j), Font_K, SolidBrush_K, 95, Zeile)
                             Zeile = Zeile + 6
@@ -443,11 +441,9 @@ Public Class Form13
         e.HasMorePages = m_Eintrag > m_Gedruckt
 
         SolidBrush_K.Dispose()
-        SolidBrush_g.Dispose()
         Font_K.Dispose()
         Font_Kfett.Dispose()
         font_K1.Dispose()
-        font_K1fett.Dispose()
         Format.Dispose()
     End Sub
 

@@ -38,7 +38,7 @@ Module [Global]
     Public MedizAktuell As Integer
     Public FensterTop As Integer
     Public FensterLeft As Integer
-    Public agg() As String
+    Public Argumente() As String
     ''' <summary>
     ''' Warning thresholds in days: up to W1 days left uses W1Farbe, and up to W2 uses W2Farbe.
     ''' </summary>
@@ -208,15 +208,15 @@ Module [Global]
         ArztTermin_Laden()
         Medi_DB_Laden()
 
-        ' This fills agg and, with -m, sets Warnung, and both are read just below. The watchers
-        ' also use the loaded medicines and appointments, so this call must stay after all
-        ' loaders.
+        ' This fills Argumente and, with -m, sets Warnung, and both are read just below. The
+        ' watchers also use the loaded medicines and appointments, so this call must stay after
+        ' all loaders.
         StartArgument_auslesen()
 
         ' With -m only the warning window can appear, and only if something was found. Otherwise
         ' main ends without showing any window.
-        If agg.Length > 1 Then
-            If agg(1).Trim = "-m" Then
+        If Argumente.Length > 1 Then
+            If Argumente(1).Trim = "-m" Then
                 If Warnung = True Then
                     Watcher.ShowDialog()
                 End If
@@ -887,12 +887,12 @@ Module [Global]
 #Region "Tagesdifferenz berechnen"
 
     Sub Datum_Berechnen()
-        Dim FICB As New FileInfo(Application.StartupPath & "\Medikamente.ini")   'Feststellung der letzten Schreibung
+        Dim Datei As New FileInfo(Application.StartupPath & "\Medikamente.ini")   'Feststellung der letzten Schreibung
 
         ' DateDiff with DayOfYear counts calendar-day boundaries, not full 24-hour spans: a save
         ' at 23:00 and a start at 01:00 the next day give 1. This must run before Medi_Laden,
         ' because Medi_Laden rewrites the file and so resets LastWriteTime.
-        Tagesdifferenz = DateDiff(DateInterval.DayOfYear, FICB.LastWriteTime, [Now])
+        Tagesdifferenz = DateDiff(DateInterval.DayOfYear, Datei.LastWriteTime, [Now])
     End Sub
 
 #End Region
@@ -917,7 +917,7 @@ Module [Global]
     End Sub
 
     Sub Einstellungen_lesen()
-        Dim Wert As String
+        Dim Schlüssel As String
         Dim Wo As Boolean
 
         Wo = File.Exists(Application.StartupPath & "\Config.ini")
@@ -926,28 +926,28 @@ Module [Global]
             Exit Sub
         Else
             Dim r As ResourceReader = New ResourceReader(Application.StartupPath & "\Config.ini")
-            Dim Grenzen As System.Collections.IDictionaryEnumerator = r.GetEnumerator()
+            Dim Einträge As System.Collections.IDictionaryEnumerator = r.GetEnumerator()
 
             ' Keys are matched by name in any order. Unknown keys are ignored, and missing ones
             ' leave the current values. Under Option Compare Text the match is case-insensitive.
-            Do While Grenzen.MoveNext
-                Wert = Grenzen.Key.ToString
-                If Wert = "Warnung1" Then
-                    W1 = Grenzen.Value
-                ElseIf Wert = "Warnung2" Then
-                    W2 = Grenzen.Value
-                ElseIf Wert = "Personen" Then
-                    PersonenAnzahl = Grenzen.Value
-                ElseIf Wert = "W1Farbe" Then
-                    W1Farbe = FromHtml(Grenzen.Value.ToString)
-                ElseIf Wert = "W2Farbe" Then
-                    W2Farbe = FromHtml(Grenzen.Value.ToString)
-                ElseIf Wert = "P1Farbe" Then
-                    P1Farbe = FromHtml(Grenzen.Value.ToString)
-                ElseIf Wert = "P2Farbe" Then
-                    P2Farbe = FromHtml(Grenzen.Value.ToString)
-                ElseIf Wert = "P3Farbe" Then
-                    P3Farbe = FromHtml(Grenzen.Value.ToString)
+            Do While Einträge.MoveNext
+                Schlüssel = Einträge.Key.ToString
+                If Schlüssel = "Warnung1" Then
+                    W1 = Einträge.Value
+                ElseIf Schlüssel = "Warnung2" Then
+                    W2 = Einträge.Value
+                ElseIf Schlüssel = "Personen" Then
+                    PersonenAnzahl = Einträge.Value
+                ElseIf Schlüssel = "W1Farbe" Then
+                    W1Farbe = FromHtml(Einträge.Value.ToString)
+                ElseIf Schlüssel = "W2Farbe" Then
+                    W2Farbe = FromHtml(Einträge.Value.ToString)
+                ElseIf Schlüssel = "P1Farbe" Then
+                    P1Farbe = FromHtml(Einträge.Value.ToString)
+                ElseIf Schlüssel = "P2Farbe" Then
+                    P2Farbe = FromHtml(Einträge.Value.ToString)
+                ElseIf Schlüssel = "P3Farbe" Then
+                    P3Farbe = FromHtml(Einträge.Value.ToString)
                 End If
             Loop
             r.Close()
@@ -955,7 +955,7 @@ Module [Global]
     End Sub
 
 #End Region
-#Region "TableBörsen"
+#Region "Listen aufbauen"
 
     ''' <summary>
     ''' Builds one row per slot, from 1 to PersonAnzMedic(1). The background depends on the days
@@ -1347,21 +1347,21 @@ Module [Global]
     ''' including trailing breaks, is trimmed first. Nothing is returned unchanged.
     ''' </summary>
     Function Eingabe_überprüfen(ByVal Prüftext As String) As String
-        Dim Plu As Short
+        Dim Länge As Short
         Dim zk As Integer
         Dim RetEinga As String
 
         If Not Prüftext Is Nothing Then
             Prüftext = Prüftext.Trim
-            Plu = Prüftext.Length
+            Länge = Prüftext.Length
             zk = 0
-            Do While zk <= Plu - 2
+            Do While zk <= Länge - 2
                 RetEinga = Prüftext.Substring(zk, 2)
                 If RetEinga = vbNewLine Or RetEinga = vbLf & vbCr Then '\r\n \n\r
                     Prüftext = Prüftext.Remove(zk, 2)
                     Prüftext = Prüftext.Insert(zk, "_||")
                     ' Two characters were replaced by three, so the loop bound grows by one.
-                    Plu += 1
+                    Länge += 1
                 End If
                 zk += 1
             Loop
@@ -1376,19 +1376,19 @@ Module [Global]
     ''' string.
     ''' </summary>
     Function Ausgabe_überprüfen(ByVal Prüftext As String) As String
-        Dim Plu As Short
+        Dim Länge As Short
         Dim zk As Integer
         Dim RetAusga As String
         Dim zc As Integer = 0
-        Dim Array1() As String
+        Dim Teile() As String
 
         If Prüftext Is Nothing Then
             Ausgabe_überprüfen = ""
             Exit Function
         Else
             Prüftext = Prüftext.Trim
-            Plu = Prüftext.Length
-            For zk = 0 To Plu - 3
+            Länge = Prüftext.Length
+            For zk = 0 To Länge - 3
                 RetAusga = Prüftext.Substring(zk, 3)
                 If RetAusga = "_||" Then
                     zc += 1
@@ -1398,13 +1398,13 @@ Module [Global]
                 Ausgabe_überprüfen = Prüftext
                 Exit Function
             End If
-            Array1 = Split(Prüftext, "_||")
+            Teile = Split(Prüftext, "_||")
             ' Split yields zc + 1 parts, one more than the markers counted.
             For zk = 0 To zc
-                If Array1(zk) Is Nothing Then
+                If Teile(zk) Is Nothing Then
                     Ausgabe_überprüfen &= vbNewLine         'Zur besseren Übersicht, aber Zeile leer
                 Else
-                    Ausgabe_überprüfen &= Array1(zk) & vbNewLine  'Zur besseren Übersicht, aber Zeile leer
+                    Ausgabe_überprüfen &= Teile(zk) & vbNewLine  'Zur besseren Übersicht, aber Zeile leer
                 End If
             Next
         End If
@@ -1483,10 +1483,10 @@ Module [Global]
         'Argumente aus der Kommandozeile auslesen
         'MediDate2.3beta -m 7 //Nach Programmstart MediDate (3.) soll Terminwarnung ausgegeben werden
 
-        agg = Environment.GetCommandLineArgs()
+        Argumente = Environment.GetCommandLineArgs()
 
-        If agg.Length > 1 Then
-            If agg.Length >= 2 And agg(1).Trim = "-m" Then
+        If Argumente.Length > 1 Then
+            If Argumente.Length >= 2 And Argumente(1).Trim = "-m" Then
                 ' Both watchers run before main decides which window to show, since both set
                 ' Warnung.
                 Watch_Termin()
@@ -1497,8 +1497,8 @@ Module [Global]
 
     ''' <summary>
     ''' Creates or overwrites MediDate.lnk in the user's Startup folder with the arguments "-m N",
-    ''' which StartArgument_auslesen reads back as agg(1) and agg(2). Non-numeric text does nothing.
-    ''' Empty text is reset to 7 and the checkbox is cleared without creating a link.
+    ''' which StartArgument_auslesen reads back as Argumente(1) and Argumente(2). Non-numeric text
+    ''' does nothing. Empty text is reset to 7 and the checkbox is cleared without creating a link.
     ''' </summary>
     Sub Link_Autostart()
 
@@ -1526,22 +1526,22 @@ Module [Global]
     End Sub
 
     ''' <summary>
-    ''' Lists appointments within KL days from now. Past dates give negative differences and are
-    ''' listed as well. Expects agg(2), the day count after -m, to exist.
+    ''' Lists appointments within Grenze days from now. Past dates give negative differences and
+    ''' are listed as well. Expects Argumente(2), the day count after -m, to exist.
     ''' </summary>
     Sub Watch_Termin()
         Dim Tagex As Double
-        Dim KL As Double
+        Dim Grenze As Double
 
         Watcher.ListView212.Items.Clear()
 
-        If agg(2) <> "" Then
-            KL = CDbl(agg(2))                          'Von der Kommandozeile auslesen
+        If Argumente(2) <> "" Then
+            Grenze = CDbl(Argumente(2))                          'Von der Kommandozeile auslesen
             For k = 1 To 3
                 For j = 1 To 10
                     If ArztTerminDate(k, j) <> "" Then
                         Tagex = DateDiff(DateInterval.DayOfYear, Now, CDate(ArztTerminDate(k, j)))
-                        If Tagex <= KL Then
+                        If Tagex <= Grenze Then
                             Warnung = True
                             item212 = Watcher.ListView212.Items.Add(PersonName(k) & ", " & PersonVName(k))
                             item212.SubItems.Add(CDate(ArztTerminDate(k, j)).ToShortDateString & "  " & ArztTerminTime(k, j))
@@ -1562,9 +1562,9 @@ Module [Global]
 
         For j = 1 To 3
             For i = 1 To PersonAnzMedic(j)
-                Dim b As Integer
-                b = CInt(MedicAusrFür(j, i))
-                If b >= 0 And b <= W1 Then     'Reicht für weniger als W1 Day
+                Dim Tage As Integer
+                Tage = CInt(MedicAusrFür(j, i))
+                If Tage >= 0 And Tage <= W1 Then     'Reicht für weniger als W1 Day
                     If MedicWatch(j, i) = True Then
                         Warnung = True
                         item211 = Watcher.ListView211.Items.Add(PersonName(j) & ", " & PersonVName(j))

@@ -63,7 +63,7 @@ Public Class StartTests
                    ArztTerminArzt(3, s) = "Dr. " & s
                    ArztTerminDate(3, s) = Today.AddDays(4).ToShortDateString
                Next
-               agg = {"MediDate.exe", "-m", "7"}
+               Argumente = {"MediDate.exe", "-m", "7"}
                Warnung = False
                Watch_Termin()
                Watch_Medic()
